@@ -5,6 +5,11 @@ Public Class Form1
     Dim savedFilename As String = ""
     Public searchString As String = DBNull.Value.ToString
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono gives a TextBox a default ContextMenu that hides ContextMenuStrip1; Windows has none.
+        txtpad.ContextMenu = Nothing
+    End Sub
+
     '==== New Doc ======
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         ' ====== If Document Has Been Modified =======
