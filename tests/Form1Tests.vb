@@ -109,8 +109,8 @@ Public Class Form1Tests
         editor.txtpad.Text = "hello world"
         Raise(editor.txtpad, "WndProc", ContextMenuMessage(editor.txtpad))
         Assert.True(editor.ContextMenuStrip1.Visible)
-        Answering(AddressOf editor.SelectAtToolStripMenuItem.PerformClick, Reply("OK", "0"), Reply("OK", "5"))
-        Assert.Equal("hello", editor.txtpad.SelectedText)
+        Answering(AddressOf editor.SelectAtToolStripMenuItem.PerformClick, Reply("OK", "2"), Reply("OK", "4"))
+        Assert.Equal("ll", editor.txtpad.SelectedText)
     End Sub
 
     <Fact>
