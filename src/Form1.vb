@@ -20,8 +20,10 @@ Public Class Form1
 
             If DialogResult = Windows.Forms.DialogResult.Yes Then
                 ' PerformClick runs msMnuSave_Click at once, with its own file dialog. Modified is
-                ' reset only if that dialog is confirmed and the write completes.
+                ' reset only if that dialog is confirmed and the write completes, and only then is
+                ' the text cleared.
                 msMnuSave.PerformClick()
+                If Not txtpad.Modified Then txtpad.Clear()
                 savedToFile = False
 
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
@@ -46,6 +48,8 @@ Public Class Form1
             If DialogResult = Windows.Forms.DialogResult.Yes Then
                 msMnuSave.PerformClick()
                 savedToFile = False
+                ' Once saved, the text is unmodified, so Open runs again and shows its dialog.
+                If Not txtpad.Modified Then ToolStripButton2.PerformClick()
 
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 savedToFile = True
@@ -102,8 +106,10 @@ Public Class Form1
             DialogResult = MessageBox.Show("The document has been modified, do you want to save the changes?", "  Document Modified", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
             If DialogResult = Windows.Forms.DialogResult.Yes Then
-                ' Yes saves through the Save button's handler, then lets the close go on.
+                ' Yes saves through the Save button's handler, then lets the close go on, unless
+                ' the save was cancelled and the text is still modified.
                 msMnuSave.PerformClick()
+                e.Cancel = txtpad.Modified
 
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 ' Leaving with e.Cancel still False lets the form close without saving.
@@ -267,6 +273,9 @@ Public Class Form1
                 ' The end position becomes a length through implicit string-to-number conversion.
                 ' For example, a start of 5 and an end of 12 select 7 characters.
                 Length = Length - Start
+                ' An end before the start selects back to it, as Windows does; Mono refuses a
+                ' negative length, so the two ends are given in order.
+                If Length < 0 Then Start = Val(Start) + Val(Length) : Length = -Length
                 Me.txtpad.Select(Start, Length)
             End If
         End If

@@ -10,7 +10,8 @@ Public Class Form3
         Try
             ' Check if we end up in the end of the file -
             ' We don't need to check for underflow - it can never go below zero.
-            Dim iSearchResult As Integer = Form1.txtpad.Text.IndexOf(txtFind.Text, cursorPosition, strCompare)
+            ' The text may have been shortened since the last search.
+            Dim iSearchResult As Integer = Form1.txtpad.Text.IndexOf(txtFind.Text, Math.Min(cursorPosition, Form1.txtpad.TextLength), strCompare)
 
             If iSearchResult <> -1 Then
 
@@ -69,8 +70,9 @@ Public Class Form3
             ' To keep the app. from hanging
             My.Application.DoEvents()
             ' The search resumes at the caret, which sits after the inserted text, so replacements
-            ' are never re-scanned: replacing "a" with "aa" moves on past both characters.
-            iSearchResult = Form1.txtpad.Text.IndexOf(txtFind.Text, Form1.txtpad.SelectionStart, strCompare)
+            ' are never re-scanned: replacing "a" with "aa" moves on past both characters. An empty
+            ' find text would match at every position, so it counts as no match.
+            iSearchResult = If(txtFind.TextLength = 0, -1, Form1.txtpad.Text.IndexOf(txtFind.Text, Form1.txtpad.SelectionStart, strCompare))
             If iSearchResult <> -1 Then
                 Form1.txtpad.Select(iSearchResult, txtFind.TextLength)
                 Form1.txtpad.ScrollToCaret()

@@ -16,6 +16,7 @@ Public Class Form1Tests
         Assert.Equal("draft", editor.txtpad.Text)
         Answering(AddressOf editor.ToolStripButton1.PerformClick, Reply("Yes"), Reply("Save", file))
         Assert.Equal("draft", IO.File.ReadAllText(file))
+        Assert.Equal("", editor.txtpad.Text)
         Type("second draft")
         Answering(AddressOf editor.ToolStripButton1.PerformClick, Reply("No"))
         Assert.Equal("", editor.txtpad.Text)
@@ -34,8 +35,9 @@ Public Class Form1Tests
         Type("draft")
         Answering(AddressOf editor.ToolStripButton2.PerformClick, Reply("Cancel"))
         Assert.Equal("draft", editor.txtpad.Text)
-        Answering(AddressOf editor.ToolStripButton2.PerformClick, Reply("Yes"), Reply("Save", file))
+        Answering(AddressOf editor.ToolStripButton2.PerformClick, Reply("Yes"), Reply("Save", file), Reply("Open", file))
         Assert.Equal("draft", IO.File.ReadAllText(file))
+        Assert.False(editor.txtpad.Modified)
         Type("second draft")
         Answering(AddressOf editor.ToolStripButton2.PerformClick, Reply("No"), Reply("Open", file))
         Assert.Equal("draft", editor.txtpad.Text)
@@ -63,6 +65,8 @@ Public Class Form1Tests
     <Fact>
     Sub ClosingWithYesSavesThenCloses()
         Type("draft")
+        Answering(AddressOf editor.Close, Reply("Yes"), Reply("Cancel"))
+        Assert.True(editor.Visible)
         Answering(AddressOf editor.Close, Reply("Yes"), Reply("Save", file))
         Assert.Equal("draft", IO.File.ReadAllText(file))
         Assert.True(editor.IsDisposed)
@@ -111,6 +115,8 @@ Public Class Form1Tests
         Assert.True(editor.ContextMenuStrip1.Visible)
         Answering(AddressOf editor.SelectAtToolStripMenuItem.PerformClick, Reply("OK", "2"), Reply("OK", "4"))
         Assert.Equal("ll", editor.txtpad.SelectedText)
+        Answering(AddressOf editor.SelectAtToolStripMenuItem.PerformClick, Reply("OK", "5"), Reply("OK", "1"))
+        Assert.Equal("ello", editor.txtpad.SelectedText)
     End Sub
 
     <Fact>

@@ -35,6 +35,10 @@ Public Class Form3Tests
         Answering(AddressOf search.btnFindNext.PerformClick, Reply("Yes"))
         Assert.Equal(0, editor.txtpad.SelectionStart)
         Assert.Equal(3, editor.txtpad.SelectionLength)
+        search.btnFindNext.PerformClick()
+        editor.txtpad.Text = "one"
+        Answering(AddressOf search.btnFindNext.PerformClick, Reply("Yes"))
+        Assert.Equal(0, editor.txtpad.SelectionStart)
     End Sub
 
     <Fact>
@@ -55,6 +59,9 @@ Public Class Form3Tests
         Answering(AddressOf search.btnReplaceAll.PerformClick, Reply("OK"))
         Assert.Equal("aa b aa b aa", editor.txtpad.Text)
         Assert.Equal("Find/Search and Replace - Replaced: 3 occurances", search.Text)
+        search.txtFind.Text = ""
+        Answering(AddressOf search.btnReplaceAll.PerformClick, Reply("OK"))
+        Assert.Equal("aa b aa b aa", editor.txtpad.Text)
     End Sub
 
     <Fact>
