@@ -191,7 +191,7 @@ Public Class Form1
     End Sub
 
     ' ====== Text Left ========
-    Private Sub LeftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles msMnuLeft.Click
+    Private Sub msMnuLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles msMnuLeft.Click
         Me.txtpad.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         ' Exactly one alignment item stays checked. The Center and Right handlers keep the same
         ' rule.
