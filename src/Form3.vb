@@ -60,7 +60,7 @@ Public Class Form3
 
     Private Sub btnReplaceAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReplaceAll.Click
         Dim iSearchResult As Integer
-        Dim iLastAccur As Integer = 0
+        Dim iReplaceCount As Integer = 0
 
         ' Replace All always starts at the top, whatever the caret position.
         Form1.txtpad.SelectionStart = 0
@@ -77,15 +77,15 @@ Public Class Form3
                 Form1.txtpad.Select(iSearchResult, txtFind.TextLength)
                 Form1.txtpad.ScrollToCaret()
                 Form1.txtpad.SelectedText = txtReplace.Text
-                iLastAccur += 1
-            ElseIf iLastAccur = 0 Then
+                iReplaceCount += 1
+            ElseIf iReplaceCount = 0 Then
                 ' The message boxes run on the last pass, when no match remains and the loop ends.
                 MessageBox.Show("Your doument doesn't appear to have any accurances of: " & txtFind.Text, " None Found", MessageBoxButtons.OK, MessageBoxIcon.None)
 
             Else
-                MessageBox.Show("Finished searching your document for: " & txtFind.Text & vbNewLine & vbNewLine & "Found and Replaced: " & iLastAccur.ToString & " accurances.", " Finished Replace All", MessageBoxButtons.OK, MessageBoxIcon.None)
+                MessageBox.Show("Finished searching your document for: " & txtFind.Text & vbNewLine & vbNewLine & "Found and Replaced: " & iReplaceCount.ToString & " accurances.", " Finished Replace All", MessageBoxButtons.OK, MessageBoxIcon.None)
             End If
-            Text = "Find/Search and Replace - Replaced: " & iLastAccur.ToString & " occurances"
+            Text = "Find/Search and Replace - Replaced: " & iReplaceCount.ToString & " occurances"
         Loop While iSearchResult >= 0 AndAlso Not cancel
 
     End Sub
