@@ -3,7 +3,7 @@ Imports System.IO
 Public Class Form1
     Dim savedToFile As Boolean = False
     Dim savedFilename As String = ""
-    Public searchString As String = DBNull.Value.ToString
+    Public searchString As String = ""
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono gives a TextBox a default ContextMenu that hides ContextMenuStrip1; Windows has none.

@@ -18,8 +18,7 @@ Public Class Form2
 
         ' Built from parts so fractional seconds are dropped from every listed format.
         Dim today As New DateTime(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
-        Dim formats() As String = Nothing
-        formats = today.GetDateTimeFormats
+        Dim formats() As String = today.GetDateTimeFormats
         lstFormats.Items.AddRange(formats)
 
     End Sub
